@@ -293,6 +293,7 @@ ProverOdnuSlovo:
         sHTML = sHTML & tHtmlEnd
 
         NameRazdela = "Analiz"
+        AnalizSlova = True
         WebForma.DocumentText = sHTML
 
         kAnaliz.Enabled = True
