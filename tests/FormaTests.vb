@@ -126,17 +126,10 @@ Public Class FormaTests
     End Sub
 
     <Fact>
-    Public Sub HelpLinkShowsHelp()
+    Public Sub HelpLinkShowsHelpAndObnovitKeepsIt()
         Using f = StartForma()
             Link(f, f.WebForma, "http://www.help/")
             Assert.Equal("Help", NameRazdela)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ObnovitKeepsHelpPage()
-        Using f = StartForma()
-            Link(f, f.WebForma, "http://www.help/")
             f.kObnovit.PerformClick()
             Assert.Equal("Help", NameRazdela)
         End Using
