@@ -28,7 +28,7 @@ Module OpenURLm
 
         ' The page redirects to URL after one second.
         sw.Write("<html><head>" & _
-                 "<META HTTP-EQUIV='REFRESH' content='1; URL=" & URL & "'>" & _
+                 "<META HTTP-EQUIV='REFRESH' content='1; URL=" & System.Net.WebUtility.HtmlEncode(URL) & "'>" & _
                  "<title>Переадресация...</title></head><body></body></html>")
 
         sw.Close()

@@ -186,6 +186,9 @@ Public Class FormaTests
             Assert.Contains("URL=http://www.wordgame-vendor.example/site/htm/photo.htm'", IO.File.ReadAllText(AppPath & "2.html"))
             Link(f, f.WebReklama, "http://www.example.org/")
             Assert.Contains("URL=http://www.example.org/'", IO.File.ReadAllText(AppPath & "2.html"))
+            ' A quote in the address must stay inside the attribute.
+            Link(f, f.WebReklama, "http://www.example.org/o'reilly?a=1&b=2")
+            Assert.Contains("URL=http://www.example.org/o&#39;reilly?a=1&amp;b=2'>", IO.File.ReadAllText(AppPath & "2.html"))
             Assert.Equal("", IO.File.ReadAllText(AppPath & "1.html"))
         End Using
     End Sub
