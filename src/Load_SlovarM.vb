@@ -19,7 +19,7 @@ Module Load_SlovarM
 
         ' A missing file stops the whole program after the message.
         If Not My.Computer.FileSystem.FileExists(BufStr) Then
-            MsgBox("Файл «" & BufStr & "» не найден.", MsgBoxStyle.Critical, "Словорубка")
+            MsgBox("Файл «" & BufStr & "» не найден.", MsgBoxStyle.Critical, tCaption)
             End
         End If
 

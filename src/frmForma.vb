@@ -144,7 +144,7 @@ Public Class frmForma
         ' Backspace (code 8) always passes.
         If Asc(t) <> 8 Then
             t = LCase(t)
-            k = InStr("абвгдеёжзийклмнопрстуфхцчшщъыьэюя-", t)
+            k = InStr(tAlfavit, t)
             ' Position 34 is the hyphen, so only the 33 letters are accepted from the keyboard.
             If k < 1 Or k > 33 Then e.KeyChar = ""
         End If
@@ -185,7 +185,7 @@ Public Class frmForma
         For k = 1 To DlinSlova
             Bukva = Mid(Slovo, k, 1)
 
-            n = InStr("абвгдеёжзийклмнопрстуфхцчшщъыьэюя-", Bukva)
+            n = InStr(tAlfavit, Bukva)
 
             If n > 0 Then
                 KolBukv = KolBukv + 1
@@ -253,7 +253,7 @@ Public Class frmForma
                     tOsn = ""
                     For c = 1 To k
                         t = Slovar(k).Spisok(Osn(n)).Slova(i, c)
-                        tOsn = tOsn & Mid("абвгдеёжзийклмнопрстуфхцчшщъыьэюя-", t, 1)
+                        tOsn = tOsn & Mid(tAlfavit, t, 1)
                     Next
 
                     ' The input word itself is not listed.
