@@ -218,7 +218,7 @@ Public Class frmForma
 
         sHTML = txtRezultat.Text & UCase(Slovo) & tFontEnd
 
-        sHTML = sHTML + "<br><font face='Times New Roman' color='#000000' size='5'>Статистика</font><table border='0' bgcolor='#7F7F7F'><tr class='txt' bgcolor='white'><td>Количество букв:</td>"
+        sHTML = sHTML & tStatistika & tTable
 
         tStatSlovi = tFont
         tStatSloviV = tTr
