@@ -22,7 +22,7 @@ Partial Class frmOproge
     'Не изменяйте ее в редакторе исходного кода.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim PictureBox2 As System.Windows.Forms.PictureBox
+        Dim picLogotip As System.Windows.Forms.PictureBox
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmOproge))
         Dim PictureBox1 As System.Windows.Forms.PictureBox
         Me.Label5 = New System.Windows.Forms.Label()
@@ -38,22 +38,22 @@ Partial Class frmOproge
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
-        PictureBox2 = New System.Windows.Forms.PictureBox()
+        picLogotip = New System.Windows.Forms.PictureBox()
         PictureBox1 = New System.Windows.Forms.PictureBox()
-        CType(PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(picLogotip, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'PictureBox2
+        'picLogotip
         '
-        PictureBox2.Enabled = False
-        PictureBox2.Image = CType(resources.GetObject("picLogotip.Image"), System.Drawing.Image)
-        PictureBox2.Location = New System.Drawing.Point(12, 12)
-        PictureBox2.Name = "picLogotip"
-        PictureBox2.Size = New System.Drawing.Size(71, 126)
-        PictureBox2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        PictureBox2.TabIndex = 16
-        PictureBox2.TabStop = False
+        picLogotip.Enabled = False
+        picLogotip.Image = CType(resources.GetObject("picLogotip.Image"), System.Drawing.Image)
+        picLogotip.Location = New System.Drawing.Point(12, 12)
+        picLogotip.Name = "picLogotip"
+        picLogotip.Size = New System.Drawing.Size(71, 126)
+        picLogotip.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        picLogotip.TabIndex = 16
+        picLogotip.TabStop = False
         '
         'PictureBox1
         '
@@ -229,7 +229,7 @@ Partial Class frmOproge
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(PictureBox2)
+        Me.Controls.Add(picLogotip)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.kClose)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -240,7 +240,7 @@ Partial Class frmOproge
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "О программе"
-        CType(PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(picLogotip, System.ComponentModel.ISupportInitialize).EndInit()
         CType(PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
